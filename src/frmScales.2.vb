@@ -1,0 +1,4 @@
+Partial Public Class frmScales
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class mkScale
+    Inherits System.Windows.Forms.Form
+
+End Class
