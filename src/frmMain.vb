@@ -298,6 +298,7 @@ Public Class frmMain
 #End Region
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        CheckExpDate()
     End Sub
 
     Private Sub mnuMkScale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMkScale.Click
