@@ -117,7 +117,7 @@ Partial Public Class frmProgressions
                         strScale1 = strScale
                         ' The ninth layout offers I, ii, IV, V and vi. iii and vii are dashed.
                         strName = "Major 9th I-ii-IV-V-vi"
-                        strNotes = "A-B-C#/Db-D-E-F#/Gb-G#Ab"
+                        strNotes = "A-B-C#/Db-D-E-F#/Gb-G#/Ab"
                         strInfo = "Major scale harmonized with ninth chords"
                         lblIlbl.Text = "I"
                         lblIIlbl.Text = "ii"
@@ -193,7 +193,7 @@ Partial Public Class frmProgressions
                         ' G#), giving steps 2-1-2-2-2-2-1. As a result ii is minor (B-D-F#), IV is
                         ' major (D-F#-A), and vi* is diminished (F#-A-C).
                         strName = "Melodic Minor Triad i-ii-III-IV-V-vi*-vii*"
-                        strNotes = "A-B-C-D-E-F#/Gb-G#-Ab"
+                        strNotes = "A-B-C-D-E-F#/Gb-G#/Ab"
                         strInfo = "Melodic minor (Ascending) scale harmonized with triad chords"
                         lblIlbl.Text = "i"
                         lblIIlbl.Text = "ii"
@@ -1856,13 +1856,13 @@ Partial Public Class frmProgressions
                         strName = "Major 6-th I-ii-IV-V"
                         strNotes = "G#/Ab A#/Bb C C#/Db D#/Eb F G"
                         strInfo = "Major scale harmonized with sixth chords"
-                        lblIlbl.Text = ""
-                        lblIIlbl.Text = ""
-                        lblIIIlbl.Text = ""
-                        lblIVlbl.Text = ""
-                        lblVlbl.Text = ""
-                        lblVIlbl.Text = ""
-                        lblVIIlbl.Text = ""
+                        lblIlbl.Text = "I"
+                        lblIIlbl.Text = "ii"
+                        lblIIIlbl.Text = "-"
+                        lblIVlbl.Text = "IV"
+                        lblVlbl.Text = "V"
+                        lblVIlbl.Text = "-"
+                        lblVIIlbl.Text = "-"
                         lblScale.Text = strScale1
                         lblI.Text = "G#/Ab6"
                         lblII.Text = "A#/Bbm6"

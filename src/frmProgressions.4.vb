@@ -43,8 +43,8 @@ Partial Public Class frmProgressions
         Me.Close()
     End Sub
     Private Sub mnuShowProg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuShowProg.Click
-        ' PerformClick raises the button's Click only while the button can be selected.
-        btnShowProg.PerformClick()
+        ' The button is hidden, and PerformClick does nothing on a hidden button.
+        SetInfo()
     End Sub
     Private Sub mnuClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClose.Click
         Me.Close()
