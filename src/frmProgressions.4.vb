@@ -43,7 +43,7 @@ Partial Public Class frmProgressions
         Me.Close()
     End Sub
     Private Sub mnuShowProg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuShowProg.Click
-        ' The button is hidden, and PerformClick does nothing on a hidden button.
+        ' The Show Progression button is hidden, so the menu item runs SetInfo itself.
         SetInfo()
     End Sub
     Private Sub mnuClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClose.Click
