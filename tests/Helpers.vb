@@ -78,12 +78,4 @@ Module Helpers
         Return owner.GetType.GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(owner)
     End Function
 
-    ''' <summary>
-    ''' Clicks a button of a shown tool window, or closes it, and waits for its fade to end.
-    ''' </summary>
-    Sub CloseAndWait(ByVal form As Form, Optional ByVal close As Action = Nothing)
-        If close Is Nothing Then form.Close() Else close()
-        Pump(Function() Not form.Visible OrElse form.IsDisposed)
-    End Sub
-
 End Module
