@@ -358,7 +358,7 @@ Partial Public Class frmChords
 
     ''' <summary>
     ''' Each case index must match the item order in lstType. Every voicing is written for the root
-    ''' A, with the open fifth string as its lowest note, and moved up the neck by lstRoot's index, a
+    ''' A, with an A on the fifth string as its lowest note, and moved up the neck by lstRoot's index, a
     ''' semitone a step. With either list cleared nothing is drawn and the fields keep their values.
     ''' </summary>
     Public Sub PickRegChord()
@@ -624,7 +624,7 @@ Partial Public Class frmChords
                 myCrdSym = "7#9, 7(+9)"
                 myCrdSteps = "1-3-5-b7-#9"
                 myRecScales = "Octatonic (H - W)"
-                intFrets = New Integer() {-1, 0, 2, 0, 1, 0}
+                intFrets = New Integer() {-1, 12, 11, 12, 13, -1}
 
             Case 37 '7(b5,b9)
                 myCrdtype = "Dominant 7th Flat 5th Flat 9th Chord"
@@ -638,7 +638,7 @@ Partial Public Class frmChords
                 myCrdSym = "7(b5,#9), 7(-5,+9)"
                 myCrdSteps = "1-3-b5-b7-#9"
                 myRecScales = "Octatonic (H - W), Super Locrian"
-                intFrets = New Integer() {-1, 0, 1, 0, 1, 3}
+                intFrets = New Integer() {-1, 12, 11, 12, 13, 11}
 
             Case 39 '7(#5,b9)
                 myCrdtype = "Dominant 7th Sharp 5th Flat 9th Chord"
@@ -652,7 +652,7 @@ Partial Public Class frmChords
                 myCrdSym = "7(#5,#9), 7(+5,+9)"
                 myCrdSteps = "1-3-#5-b7-#9"
                 myRecScales = "Super Locrian"
-                intFrets = New Integer() {-1, 0, 3, 0, 1, 1}
+                intFrets = New Integer() {-1, 12, 11, 12, 13, 13}
 
             Case 41 '9
                 myCrdtype = "Dominant 9th Chord"
@@ -710,9 +710,12 @@ Partial Public Class frmChords
                 myRecScales = "Octatonic (H - W)"
                 intFrets = New Integer() {-1, 0, 4, 3, 2, 3}
         End Select
-        ' A muted string stays muted, and every other string moves up by the root's index.
+        ' A muted string stays muted, and every other string moves up by the root's index, or an
+        ' octave below that where the shape would pass the 15th fret, the last one the board draws.
+        Dim intShift As Integer = lstRoot.SelectedIndex
+        If intFrets.Max() + intShift > 15 Then intShift -= 12
         For intString As Integer = 0 To 5
-            If intFrets(intString) > -1 Then intFrets(intString) += lstRoot.SelectedIndex
+            If intFrets(intString) > -1 Then intFrets(intString) += intShift
         Next
         ShowCrd(intFrets(0), intFrets(1), intFrets(2), intFrets(3), intFrets(4), intFrets(5))
     End Sub

@@ -108,8 +108,7 @@ Public Class ChordsTests
     ''' <summary>
     ''' Every root and type: only the chord's notes sound, the lowest is the root, and the third (or
     ''' sus tone), the seventh and every added or altered tone sound. Only the fifth, the 9th of an 11
-    ''' or 13 chord, the 11th of a 13 chord and the third of an 11 chord may be left out. A #9 chord
-    ''' has its third and its #9 only on the B string within frets 0 to 4, so it keeps the #9.
+    ''' or 13 chord, the 11th of a 13 chord and the third of an 11 chord may be left out.
     ''' </summary>
     <Fact>
     Sub EveryRegularChordSoundsItsOwnNotesOverItsRoot()
@@ -129,7 +128,7 @@ Public Class ChordsTests
                 Dim chord11 = Not chord13 AndAlso name.Contains("11") AndAlso Not name.Contains("#11")
                 For Each degree In steps
                     Dim mayLack = degree = "1" OrElse degree = "5" OrElse (chord13 AndAlso (degree = "9" OrElse degree = "11")) OrElse
-                        (chord11 AndAlso (degree = "9" OrElse degree = "3" OrElse degree = "b3")) OrElse (name.Contains("#9") AndAlso degree = "3")
+                        (chord11 AndAlso (degree = "9" OrElse degree = "3" OrElse degree = "b3"))
                     If Not mayLack Then Assert.True(sounding.Contains(Semitones(degree)), context & " lacks " & degree)
                 Next
             Next
