@@ -56,6 +56,11 @@ Public Class mySound
 #Region "Subs"
 
     ''' <summary>
+    ''' Holds the sound now playing pinned, as SND_ASYNC reads it after PlayWavFile returns.
+    ''' </summary>
+    Private Shared hndPlaying As GCHandle
+
+    ''' <summary>
     ''' The name is appended to the namespace prefix, so "x.wav" looks up the resource
     ''' "TalvoRo.GuitarInstructorv1.x.wav". If no such resource exists, nothing plays and no error
     ''' is raised.
@@ -68,10 +73,15 @@ Public Class mySound
                 Dim data As Byte() = New [Byte](sri.Length) {}
                 sri.Read(data, 0, Int(sri.Length))
                 ' SND_MEMORY makes the bytes themselves the sound, so the resource must be a
-                ' complete WAV image. SND_ASYNC returns before playback ends.
+                ' complete WAV image. SND_ASYNC returns before playback ends, so the bytes stay
+                ' pinned until the next sound has replaced them.
+                Dim hndLast As GCHandle = hndPlaying
+                hndPlaying = GCHandle.Alloc(data, GCHandleType.Pinned)
                 PlaySound1(data, IntPtr.Zero, _
                  SND_ASYNC Or SND_MEMORY)
+                If hndLast.IsAllocated Then hndLast.Free()
             End If
+            sri.Close()
         End If
     End Sub
 
