@@ -37,6 +37,7 @@ Public Class frmMain
         ' ShowDialog blocks, so the status panel is cleared only after the tool window closes.
         ' Only one tool opened this way can be open at a time.
         frmChords.ShowDialog()
+        frmChords.Dispose()
         statOpenPanel0.Text = ""
         statOpenPanel0.BorderStyle = StatusBarPanelBorderStyle.None
     End Sub
@@ -60,6 +61,7 @@ Public Class frmMain
         statOpenPanel0.BorderStyle = StatusBarPanelBorderStyle.Raised
         Dim frmProgressions As New frmProgressions
         frmProgressions.ShowDialog()
+        frmProgressions.Dispose()
         statOpenPanel0.Text = ""
         statOpenPanel0.BorderStyle = StatusBarPanelBorderStyle.None
     End Sub
@@ -81,6 +83,7 @@ Public Class frmMain
         statOpenPanel0.BorderStyle = StatusBarPanelBorderStyle.Raised
         Dim frmScales As New frmScales
         frmScales.ShowDialog()
+        frmScales.Dispose()
         statOpenPanel0.Text = ""
         statOpenPanel0.BorderStyle = StatusBarPanelBorderStyle.None
     End Sub
@@ -102,6 +105,7 @@ Public Class frmMain
         statOpenPanel0.BorderStyle = StatusBarPanelBorderStyle.Raised
         Dim frmTuner As New frmTuner
         frmTuner.ShowDialog()
+        frmTuner.Dispose()
         statOpenPanel0.Text = ""
         statOpenPanel0.BorderStyle = StatusBarPanelBorderStyle.None
     End Sub
@@ -123,6 +127,7 @@ Public Class frmMain
         statOpenPanel0.BorderStyle = StatusBarPanelBorderStyle.Raised
         Dim frmMetronome As New frmMetronome
         frmMetronome.ShowDialog()
+        frmMetronome.Dispose()
         statOpenPanel0.Text = ""
         statOpenPanel0.BorderStyle = StatusBarPanelBorderStyle.None
     End Sub
@@ -146,6 +151,7 @@ Public Class frmMain
     Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
         Dim intAbout As New frmAbout
         intAbout.ShowDialog()
+        intAbout.Dispose()
     End Sub
 
     Private Sub cmnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuExit.Click

@@ -52,6 +52,7 @@ Partial Public Class frmProgressions
     Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
         Dim frmAboutTemp As New frmAbout
         frmAboutTemp.ShowDialog()
+        frmAboutTemp.Dispose()
     End Sub
 #End Region
 

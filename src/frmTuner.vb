@@ -95,6 +95,7 @@ Public Class frmTuner
         ' when click on help/about frmAbout will show as dialog
         Dim a As New frmAbout
         a.ShowDialog()
+        a.Dispose()
 
     End Sub
 

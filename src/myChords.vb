@@ -33,6 +33,7 @@ Public Class myChords
         frmCrdInfo.lblSteps.Text = "" + CrdSteps
         frmCrdInfo.lblRecScales.Text = "" + RecScales
         frmCrdInfo.ShowDialog()
+        frmCrdInfo.Dispose()
     End Function
 
 End Class
