@@ -734,7 +734,7 @@ Partial Public Class frmChords
     Private Sub lstType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstType.SelectedIndexChanged
         ' Runs before More Info is enabled so the fields it passes are filled for this selection.
         PickRegChord()
-        btnMoreInfo.Enabled = True
+        btnMoreInfo.Enabled = lstType.SelectedIndex > -1
     End Sub
 
     ''' <summary>
@@ -795,12 +795,11 @@ Partial Public Class frmChords
         lstRoot.Enabled = False
         lstType.Enabled = False
         lstSpecChords.Enabled = True
-        ' Clearing these selections can raise the list handlers, which enable btnMoreInfo. The
-        ' disable below has to come after them to win.
+        ' Clearing these selections can raise the list handlers. The disable below comes after
+        ' them.
         lstRoot.SelectedIndex = -1
         lstType.SelectedIndex = -1
-        ' This must follow the selection resets above, or a list handler would leave the button
-        ' enabled with nothing chosen.
+        ' This follows the selection resets above, after the list handlers they raise.
         btnMoreInfo.Enabled = False
         ' This goes through the same reset as the Reset button.
         btnReset.PerformClick()

@@ -54,6 +54,8 @@ Public Class ChordsTests
                                                                info.btnClose.PerformClick()
                                                            End Sub)
         Assert.Equal("C maj7|Major 7th Chord|maj7, M7, Ma7|1-3-5-7|Major, Lydian", seen)
+        chords.lstRoot.SelectedIndex = 5
+        Assert.False(chords.btnMoreInfo.Enabled)
         chords.Dispose()
     End Sub
 
