@@ -748,7 +748,7 @@ Partial Public Class frmProgressions
                     Case 2
                         strScale1 = strScale
                         strName = "Major 6-th I-ii-IV-V"
-                        strNotes = "C#/Db-D#/Eb-F-F#/Gb-G#/Ab-A#/Bb C"
+                        strNotes = "C#/Db-D#/Eb-F-F#/Gb-G#/Ab-A#/Bb-C"
                         strInfo = "Major scale harmonized with sixth chords"
                         lblIlbl.Text = "I"
                         lblIIlbl.Text = "ii"
@@ -1334,7 +1334,7 @@ Partial Public Class frmProgressions
                     Case 0
                         strScale1 = strScale
                         strName = "Major triads I-ii-iii-IV-V-vi-vii*"
-                        strNotes = "F G A A#/Bb C D E"
+                        strNotes = "F-G-A-A#/Bb-C-D-E"
                         strInfo = "Major scale harmonized with triad chords"
                         lblIlbl.Text = "I"
                         lblIIlbl.Text = "ii"
@@ -1854,7 +1854,7 @@ Partial Public Class frmProgressions
                     Case 2
                         strScale1 = strScale
                         strName = "Major 6-th I-ii-IV-V"
-                        strNotes = "G#/Ab A#/Bb C C#/Db D#/Eb F G"
+                        strNotes = "G#/Ab-A#/Bb-C-C#/Db-D#/Eb-F-G"
                         strInfo = "Major scale harmonized with sixth chords"
                         lblIlbl.Text = "I"
                         lblIIlbl.Text = "ii"
