@@ -1,4 +1,0 @@
-Partial Public Class frmScales
-    Inherits System.Windows.Forms.Form
-
-End Class
