@@ -149,9 +149,9 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
-        Dim intAbout As New frmAbout
-        intAbout.ShowDialog()
-        intAbout.Dispose()
+        Dim frmAboutTemp As New frmAbout
+        frmAboutTemp.ShowDialog()
+        frmAboutTemp.Dispose()
     End Sub
 
     Private Sub cmnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuExit.Click

@@ -93,9 +93,9 @@ Public Class frmTuner
 
     Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
         ' when click on help/about frmAbout will show as dialog
-        Dim a As New frmAbout
-        a.ShowDialog()
-        a.Dispose()
+        Dim frmAboutTemp As New frmAbout
+        frmAboutTemp.ShowDialog()
+        frmAboutTemp.Dispose()
 
     End Sub
 
