@@ -1,7 +1,7 @@
 Partial Public Class frmScales
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmScales1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmScales_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         ' Load calls ResetAll, so the form always opens with only the open-string markers showing,
@@ -213,16 +213,16 @@ Partial Public Class frmScales
 #End Region
 
     ''' <summary>
-    ''' Looks up scale number int in the catalogue and stores its name and step list in strScaleName
-    ''' and strScaleSteps. It shows nothing and returns nothing, so a caller reads those two fields
+    ''' Looks up scale number intScale in the catalogue and stores its name and step list in
+    ''' strScaleName and strScaleSteps. It shows nothing and returns nothing, so a caller reads those two fields
     ''' after the call.
     ''' </summary>
-    Public Sub ScaleInfo(ByVal int As Integer)
+    Public Sub ScaleInfo(ByVal intScale As Integer)
 
         ' Valid numbers run from 0 to 85. There is no Case Else, so any other value leaves both
         ' fields holding whatever the last matching call set, or Nothing if no call has matched
         ' yet. The caller cannot tell a miss from a hit by looking at the fields.
-        Select Case int
+        Select Case intScale
             ' Each step list gives scale degrees counted from the root, separated by commas, with
             ' a leading b for flat and # for sharp. For example, Major here has seven degrees,
             ' "1,2,3,4,5,6,7", and Pentatonic Minor at case 7 has five, "1,b3,4,5,b7".
