@@ -44,7 +44,7 @@ Public Class mySound
 
 
     <DllImport("winmm.dll", EntryPoint:="PlaySound", ExactSpelling:=True, CharSet:=CharSet.Ansi, SetLastError:=True)> _
-    Public Shared Function PlaySound1( _
+    Public Shared Function PlaySound( _
         ByVal data As Byte(), _
         ByVal hMod As IntPtr, _
         ByVal dwFlags As Integer _
@@ -77,7 +77,7 @@ Public Class mySound
                 ' pinned until the next sound has replaced them.
                 Dim hndLast As GCHandle = hndPlaying
                 hndPlaying = GCHandle.Alloc(data, GCHandleType.Pinned)
-                PlaySound1(data, IntPtr.Zero, _
+                PlaySound(data, IntPtr.Zero, _
                  SND_ASYNC Or SND_MEMORY)
                 If hndLast.IsAllocated Then hndLast.Free()
             End If
